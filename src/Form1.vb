@@ -1,0 +1,12 @@
+Public Class Form1
+
+   Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
+      Form2.Show()
+   End Sub
+
+   Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
+      ' The settings window opens on its about tab once.
+      tabtab = True
+      Form2.Show()
+   End Sub
+End Class
