@@ -9,4 +9,9 @@ Public Class Form1
       tabtab = True
       Form2.Show()
    End Sub
+
+   Private Sub Form1_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Activated
+      ' Applies the playlist visibility that the chosen skin asks for.
+      ListBox1.Visible = showlist
+   End Sub
 End Class

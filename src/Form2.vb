@@ -60,7 +60,7 @@ Public Class Form2
       Dim ch As FileSystemInfo() = di.GetFileSystemInfos("*.btv")
 
       For i As Integer = 0 To ch.GetUpperBound(0)
-         Me.ComboBox1.Items.Add(ch(i))
+         Me.ComboBox1.Items.Add(ch(i).Name)
       Next
       ' On a drop-down list, matching text selects that item and raises SelectedIndexChanged,
       ' which reapplies the skin.
@@ -187,7 +187,7 @@ Public Class Form2
             If str = "Nothing" Then
                Form1.BackgroundImage = Nothing
             Else
-               Form1.BackgroundImage = Image.FromFile(Application.StartupPath & "\skins\" & str)
+               Form1.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "skins", str))
             End If
 
             str = sr.ReadLine

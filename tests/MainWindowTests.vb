@@ -32,6 +32,11 @@ Public MustInherit Class WindowsTest
       Main.Button10.PerformClick()
    End Sub
 
+   ' Raises an event that only the user or the window manager raises, such as Scroll or Activated.
+   Protected Shared Sub Raise(target As Control, handler As String)
+      target.GetType().GetMethod(handler, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(target, {EventArgs.Empty})
+   End Sub
+
    Public Sub Dispose() Implements IDisposable.Dispose
       BriviRo.My.MyProject.Forms.Form2 = Nothing
       BriviRo.My.MyProject.Forms.Form1 = Nothing
@@ -72,7 +77,7 @@ Public Class MainWindowTests
       Assert.Equal(-30, Settings.TrackBar2.Value)
       Assert.True(Settings.CheckBox5.Checked)
       Assert.Equal("http://tvradio.example/", Settings.ComboBox6.Text)
-      Assert.Contains(Settings.ComboBox1.Items.Cast(Of Object)(), Function(i) i.ToString().EndsWith("Default.btv"))
+      Assert.Contains(Of Object)("Default.btv", Settings.ComboBox1.Items.Cast(Of Object)())
    End Sub
 
    <Fact>
