@@ -87,13 +87,12 @@ Partial Class Form1
       '
       Me.Label1.Location = New System.Drawing.Point(4, 250)
       Me.Label1.Name = "Label1"
-      Me.Label1.Size = New System.Drawing.Size(320, 16)
+      Me.Label1.Size = New System.Drawing.Size(288, 16)
       Me.Label1.TabIndex = 4
       Me.Label1.Text = "Канал не выбран"
       '
       'Button1
       '
-      Me.Button1.FlatStyle = System.Windows.Forms.FlatStyle.Standard
       Me.Button1.Image = Global.BriviRo.My.Resources.Resources.play
       Me.Button1.Location = New System.Drawing.Point(4, 270)
       Me.Button1.Name = "Button1"
@@ -103,7 +102,6 @@ Partial Class Form1
       '
       'Button2
       '
-      Me.Button2.FlatStyle = System.Windows.Forms.FlatStyle.Standard
       Me.Button2.Image = Global.BriviRo.My.Resources.Resources._stop
       Me.Button2.Location = New System.Drawing.Point(36, 270)
       Me.Button2.Name = "Button2"
@@ -113,7 +111,6 @@ Partial Class Form1
       '
       'Button3
       '
-      Me.Button3.FlatStyle = System.Windows.Forms.FlatStyle.Standard
       Me.Button3.Image = Global.BriviRo.My.Resources.Resources.full
       Me.Button3.Location = New System.Drawing.Point(68, 270)
       Me.Button3.Name = "Button3"
@@ -123,7 +120,6 @@ Partial Class Form1
       '
       'Button4
       '
-      Me.Button4.FlatStyle = System.Windows.Forms.FlatStyle.Standard
       Me.Button4.Image = Global.BriviRo.My.Resources.Resources.list1
       Me.Button4.Location = New System.Drawing.Point(100, 270)
       Me.Button4.Name = "Button4"
@@ -133,7 +129,6 @@ Partial Class Form1
       '
       'Button5
       '
-      Me.Button5.FlatStyle = System.Windows.Forms.FlatStyle.Standard
       Me.Button5.Image = Global.BriviRo.My.Resources.Resources.volON
       Me.Button5.Location = New System.Drawing.Point(132, 270)
       Me.Button5.Name = "Button5"
@@ -143,7 +138,6 @@ Partial Class Form1
       '
       'Button6
       '
-      Me.Button6.FlatStyle = System.Windows.Forms.FlatStyle.Standard
       Me.Button6.Image = Global.BriviRo.My.Resources.Resources.love_plus
       Me.Button6.Location = New System.Drawing.Point(164, 270)
       Me.Button6.Name = "Button6"
@@ -153,7 +147,6 @@ Partial Class Form1
       '
       'Button7
       '
-      Me.Button7.FlatStyle = System.Windows.Forms.FlatStyle.Standard
       Me.Button7.Image = Global.BriviRo.My.Resources.Resources.love_minus
       Me.Button7.Location = New System.Drawing.Point(196, 270)
       Me.Button7.Name = "Button7"
@@ -163,7 +156,6 @@ Partial Class Form1
       '
       'Button8
       '
-      Me.Button8.FlatStyle = System.Windows.Forms.FlatStyle.Standard
       Me.Button8.Image = Global.BriviRo.My.Resources.Resources.my_plus
       Me.Button8.Location = New System.Drawing.Point(228, 270)
       Me.Button8.Name = "Button8"
@@ -173,7 +165,6 @@ Partial Class Form1
       '
       'Button9
       '
-      Me.Button9.FlatStyle = System.Windows.Forms.FlatStyle.Standard
       Me.Button9.Image = Global.BriviRo.My.Resources.Resources.my_minus
       Me.Button9.Location = New System.Drawing.Point(260, 270)
       Me.Button9.Name = "Button9"
@@ -183,7 +174,6 @@ Partial Class Form1
       '
       'Button10
       '
-      Me.Button10.FlatStyle = System.Windows.Forms.FlatStyle.Standard
       Me.Button10.Image = Global.BriviRo.My.Resources.Resources.settings
       Me.Button10.Location = New System.Drawing.Point(432, 270)
       Me.Button10.Name = "Button10"
@@ -193,7 +183,6 @@ Partial Class Form1
       '
       'Button15
       '
-      Me.Button15.FlatStyle = System.Windows.Forms.FlatStyle.Standard
       Me.Button15.Image = Global.BriviRo.My.Resources.Resources.info
       Me.Button15.Location = New System.Drawing.Point(464, 270)
       Me.Button15.Name = "Button15"
