@@ -151,11 +151,12 @@ Public Class Form2
       ' combo back color, label text color, list and combo text color, background image name or
       ' "Nothing", "True" to show the playlist, "True" for Standard buttons (anything else gives
       ' Popup).
+      Dim sr As IO.StreamReader = Nothing
       Try
          Dim filename As String = Application.StartupPath & "\skins\" & Me.ComboBox1.Text
          If System.IO.File.Exists(filename) Then
             Dim str As String
-            Dim sr As IO.StreamReader = IO.File.OpenText(filename)
+            sr = IO.File.OpenText(filename)
             str = sr.ReadLine
             Color1 = str
             Color()
@@ -258,6 +259,8 @@ Public Class Form2
          Form1.Button3.FlatStyle = FlatStyle.Standard
          Form1.Button4.FlatStyle = FlatStyle.Standard
          Form1.Button8.FlatStyle = FlatStyle.Standard
+      Finally
+         If sr IsNot Nothing Then sr.Close()
       End Try
 
       ' Reached after success or after the fallback, so the chosen name is stored either way. A
