@@ -52,15 +52,14 @@ Public Class Form2
          CheckBox6.Checked = True
       End If
 
-      Dim path As String = Application.StartupPath
-      Dim bardak As String = path & "\skins"
-      Dim di As DirectoryInfo = New DirectoryInfo(bardak)
+      Dim skinsFolder As String = Application.StartupPath & "\skins"
+      Dim di As DirectoryInfo = New DirectoryInfo(skinsFolder)
       ' Throws if the skins folder does not exist. With no .btv files the loop does not run and
       ' the list stays empty.
-      Dim ch As FileSystemInfo() = di.GetFileSystemInfos("*.btv")
+      Dim skinFiles As FileSystemInfo() = di.GetFileSystemInfos("*.btv")
 
-      For i As Integer = 0 To ch.GetUpperBound(0)
-         Me.ComboBox1.Items.Add(ch(i).Name)
+      For i As Integer = 0 To skinFiles.GetUpperBound(0)
+         Me.ComboBox1.Items.Add(skinFiles(i).Name)
       Next
       ' On a drop-down list, matching text selects that item and raises SelectedIndexChanged,
       ' which reapplies the skin.
