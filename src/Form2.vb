@@ -35,7 +35,7 @@ Public Class Form2
       TrackBar1.Value = CInt(Settings1.Default.Opacity * 100)
       Label3.Text = CStr(Settings1.Default.Opacity * 100)
       ' TrackBar2 spans -100 to 100, the same range as the player's left-right balance.
-      TrackBar2.Value = (Settings1.Default.balance)
+      TrackBar2.Value = Settings1.Default.balance
       Label5.Text = CStr(Settings1.Default.balance)
 
       ' The setting and the box are inverted: hotkeys True means media keys work, and CheckBox5 is
@@ -142,8 +142,7 @@ Public Class Form2
    End Sub
 
    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
-      If System.IO.File.Exists(Application.StartupPath & "\skins\" & Me.ComboBox1.Text) Then
-      Else
+      If Not System.IO.File.Exists(Application.StartupPath & "\skins\" & Me.ComboBox1.Text) Then
          Return
       End If
       ' Skin file layout, one value per line in this order: form and TrackBar back color, list and
@@ -156,27 +155,23 @@ Public Class Form2
          If System.IO.File.Exists(filename) Then
             Dim str As String
             sr = IO.File.OpenText(filename)
-            str = sr.ReadLine
-            Color1 = str
+            Color1 = sr.ReadLine
             Color()
             Form1.BackColor = Color2
             Form1.TrackBar1.BackColor = Color2
 
-            str = sr.ReadLine
-            Color1 = str
+            Color1 = sr.ReadLine
             Color()
             Form1.ListBox1.BackColor = Color2
             Form1.ComboBox1.BackColor = Color2
 
-            str = sr.ReadLine
-            Color1 = str
+            Color1 = sr.ReadLine
             Color()
             Form1.Label1.ForeColor = Color2
             Form1.Label2.ForeColor = Color2
             Form1.Label3.ForeColor = Color2
 
-            str = sr.ReadLine
-            Color1 = str
+            Color1 = sr.ReadLine
             Color()
             Form1.ListBox1.ForeColor = Color2
             Form1.ComboBox1.ForeColor = Color2
