@@ -155,26 +155,26 @@ Public Class Form2
          If System.IO.File.Exists(filename) Then
             Dim str As String
             sr = IO.File.OpenText(filename)
-            Color1 = sr.ReadLine
+            colorName = sr.ReadLine
             Color()
-            Form1.BackColor = Color2
-            Form1.TrackBar1.BackColor = Color2
+            Form1.BackColor = skinColor
+            Form1.TrackBar1.BackColor = skinColor
 
-            Color1 = sr.ReadLine
+            colorName = sr.ReadLine
             Color()
-            Form1.ListBox1.BackColor = Color2
-            Form1.ComboBox1.BackColor = Color2
+            Form1.ListBox1.BackColor = skinColor
+            Form1.ComboBox1.BackColor = skinColor
 
-            Color1 = sr.ReadLine
+            colorName = sr.ReadLine
             Color()
-            Form1.Label1.ForeColor = Color2
-            Form1.Label2.ForeColor = Color2
-            Form1.Label3.ForeColor = Color2
+            Form1.Label1.ForeColor = skinColor
+            Form1.Label2.ForeColor = skinColor
+            Form1.Label3.ForeColor = skinColor
 
-            Color1 = sr.ReadLine
+            colorName = sr.ReadLine
             Color()
-            Form1.ListBox1.ForeColor = Color2
-            Form1.ComboBox1.ForeColor = Color2
+            Form1.ListBox1.ForeColor = skinColor
+            Form1.ComboBox1.ForeColor = skinColor
 
             str = sr.ReadLine
             ' Only the exact text "Nothing" clears the image. Any other value is a file name
@@ -270,68 +270,68 @@ Public Class Form2
    End Sub
 
    ''' <summary>
-   ''' Maps the name in Color1 to Color2. An unrecognised name leaves Color2 as the previous call
-   ''' set it, so that skin line reuses the color before it.
+   ''' Maps the name in colorName to skinColor. An unrecognised name leaves skinColor as the
+   ''' previous call set it, so that skin line reuses the color before it.
    ''' </summary>
    Private Sub Color()
-      If Color1 = "Control" Then
-         Color2 = SystemColors.Control
-      ElseIf Color1 = "Window" Then
-         Color2 = SystemColors.Window
-      ElseIf Color1 = "Aqua" Then
-         Color2 = System.Drawing.Color.Aqua
-      ElseIf Color1 = "LightCyan" Then
-         Color2 = System.Drawing.Color.LightCyan
-      ElseIf Color1 = "ControlText" Then
-         Color2 = SystemColors.ControlText
-      ElseIf Color1 = "DarkGray" Then
-         Color2 = System.Drawing.Color.DarkGray
-      ElseIf Color1 = "Red" Then
-         Color2 = System.Drawing.Color.Red
-      ElseIf Color1 = "OrangeRed" Then
-         Color2 = System.Drawing.Color.OrangeRed
-      ElseIf Color1 = "Orange" Then
-         Color2 = System.Drawing.Color.Orange
-      ElseIf Color1 = "Violet" Then
-         Color2 = System.Drawing.Color.Violet
-      ElseIf Color1 = "NavajoWhite" Then
-         Color2 = System.Drawing.Color.NavajoWhite
-      ElseIf Color1 = "Magenta" Then
-         Color2 = System.Drawing.Color.Magenta
-      ElseIf Color1 = "Pink" Then
-         Color2 = System.Drawing.Color.Pink
-      ElseIf Color1 = "LavenderBlush" Then
-         Color2 = System.Drawing.Color.LavenderBlush
-      ElseIf Color1 = "Lavender" Then
-         Color2 = System.Drawing.Color.Lavender
-      ElseIf Color1 = "GhostWhite" Then
-         Color2 = System.Drawing.Color.GhostWhite
-      ElseIf Color1 = "Lime" Then
-         Color2 = System.Drawing.Color.Lime
-      ElseIf Color1 = "Honeydew" Then
-         Color2 = System.Drawing.Color.Honeydew
-      ElseIf Color1 = "Cyan" Then
-         Color2 = System.Drawing.Color.Cyan
-      ElseIf Color1 = "White" Then
-         Color2 = System.Drawing.Color.White
-      ElseIf Color1 = "LightGray" Then
-         Color2 = System.Drawing.Color.LightGray
-      ElseIf Color1 = "Black" Then
-         Color2 = System.Drawing.Color.Black
-      ElseIf Color1 = "LightYellow" Then
-         Color2 = System.Drawing.Color.LightYellow
-      ElseIf Color1 = "Indigo" Then
-         Color2 = System.Drawing.Color.Indigo
-      ElseIf Color1 = "DodgerBlue" Then
-         Color2 = System.Drawing.Color.DodgerBlue
-      ElseIf Color1 = "PaleGreen" Then
-         Color2 = System.Drawing.Color.PaleGreen
-      ElseIf Color1 = "Blue" Then
-         Color2 = System.Drawing.Color.Blue
-      ElseIf Color1 = "Yellow" Then
-         Color2 = System.Drawing.Color.Yellow
-      ElseIf Color1 = "Brown" Then
-         Color2 = System.Drawing.Color.Brown
+      If colorName = "Control" Then
+         skinColor = SystemColors.Control
+      ElseIf colorName = "Window" Then
+         skinColor = SystemColors.Window
+      ElseIf colorName = "Aqua" Then
+         skinColor = System.Drawing.Color.Aqua
+      ElseIf colorName = "LightCyan" Then
+         skinColor = System.Drawing.Color.LightCyan
+      ElseIf colorName = "ControlText" Then
+         skinColor = SystemColors.ControlText
+      ElseIf colorName = "DarkGray" Then
+         skinColor = System.Drawing.Color.DarkGray
+      ElseIf colorName = "Red" Then
+         skinColor = System.Drawing.Color.Red
+      ElseIf colorName = "OrangeRed" Then
+         skinColor = System.Drawing.Color.OrangeRed
+      ElseIf colorName = "Orange" Then
+         skinColor = System.Drawing.Color.Orange
+      ElseIf colorName = "Violet" Then
+         skinColor = System.Drawing.Color.Violet
+      ElseIf colorName = "NavajoWhite" Then
+         skinColor = System.Drawing.Color.NavajoWhite
+      ElseIf colorName = "Magenta" Then
+         skinColor = System.Drawing.Color.Magenta
+      ElseIf colorName = "Pink" Then
+         skinColor = System.Drawing.Color.Pink
+      ElseIf colorName = "LavenderBlush" Then
+         skinColor = System.Drawing.Color.LavenderBlush
+      ElseIf colorName = "Lavender" Then
+         skinColor = System.Drawing.Color.Lavender
+      ElseIf colorName = "GhostWhite" Then
+         skinColor = System.Drawing.Color.GhostWhite
+      ElseIf colorName = "Lime" Then
+         skinColor = System.Drawing.Color.Lime
+      ElseIf colorName = "Honeydew" Then
+         skinColor = System.Drawing.Color.Honeydew
+      ElseIf colorName = "Cyan" Then
+         skinColor = System.Drawing.Color.Cyan
+      ElseIf colorName = "White" Then
+         skinColor = System.Drawing.Color.White
+      ElseIf colorName = "LightGray" Then
+         skinColor = System.Drawing.Color.LightGray
+      ElseIf colorName = "Black" Then
+         skinColor = System.Drawing.Color.Black
+      ElseIf colorName = "LightYellow" Then
+         skinColor = System.Drawing.Color.LightYellow
+      ElseIf colorName = "Indigo" Then
+         skinColor = System.Drawing.Color.Indigo
+      ElseIf colorName = "DodgerBlue" Then
+         skinColor = System.Drawing.Color.DodgerBlue
+      ElseIf colorName = "PaleGreen" Then
+         skinColor = System.Drawing.Color.PaleGreen
+      ElseIf colorName = "Blue" Then
+         skinColor = System.Drawing.Color.Blue
+      ElseIf colorName = "Yellow" Then
+         skinColor = System.Drawing.Color.Yellow
+      ElseIf colorName = "Brown" Then
+         skinColor = System.Drawing.Color.Brown
       End If
    End Sub
 

@@ -8,7 +8,7 @@ Module Module1
    Public showlist As Boolean = True
    Public style As String = Settings1.Default.style
    Public server As String = Settings1.Default.server
-   Public Color1 As String
-   Public Color2 As System.Drawing.Color
+   Public colorName As String
+   Public skinColor As System.Drawing.Color
 
 End Module
