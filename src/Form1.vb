@@ -6,7 +6,7 @@ Public Class Form1
 
    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
       ' The settings window opens on its about tab once.
-      tabtab = True
+      openAboutTab = True
       Form2.Show()
    End Sub
 

@@ -10,9 +10,9 @@ Public Class Form2
    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
       ' Opens straight on the about tab once, then clears the request so the next opening starts
       ' on the first tab.
-      If tabtab = True Then
+      If openAboutTab = True Then
          TabControl1.SelectTab(3)
-         tabtab = False
+         openAboutTab = False
       End If
 
       Me.Opacity = Settings1.Default.Opacity

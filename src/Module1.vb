@@ -2,7 +2,7 @@ Module Module1
 
    ' Values shared by the main window and the settings window. Those with a stored setting of the
    ' same name start from it.
-   Public tabtab As Boolean
+   Public openAboutTab As Boolean
    Public hotkeys As Boolean = Settings1.Default.hotkeys
    Public escape As Boolean = Settings1.Default.escape
    Public showlist As Boolean = True
