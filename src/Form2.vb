@@ -117,7 +117,7 @@ Public Class Form2
       Process.Start("http://guestbook.tvradio.example/")
    End Sub
 
-   Private Sub Form4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+   Private Sub Form2_LoadOpacity(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
       Me.Opacity = Settings1.Default.Opacity
    End Sub
 
